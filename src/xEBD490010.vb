@@ -42,7 +42,7 @@ Public Class xEBD490010
             doc.LoadXml(stringXML)
             Return True
         Catch ex As Exception
-            MsgXML = ex.Message.ToString()
+            MsgXML = ex.Message
             Return False
         End Try
     End Function
@@ -65,20 +65,19 @@ Public Class xEBD490010
     Private Sub SaveBarButtonItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveBarButtonItem.ItemClick
         If IsValidXML(ContentRichEditControl.Text) Then
             ' The editor text is saved as shown, including the indentation PrettyXML added.
-            Dim IdReport As Long = New CLS_DashboardBAL().Save(New CLS_DashboardInfo With {.Id = Me.DashboardInfo.Id, .XMLContent = ContentRichEditControl.Text, .Name = Me.DashboardInfo.Name, .XMLName = Me.DashboardInfo.XMLName}, Nothing)
-            MessageBox.Show(String.Format("XML del dashboard '{0}' con ID {1} ha sido actualizado", Me.DashboardInfo.Name, IdReport), "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Dim IdDashboard As Long = New CLS_DashboardBAL().Save(New CLS_DashboardInfo With {.Id = Me.DashboardInfo.Id, .XMLContent = ContentRichEditControl.Text, .Name = Me.DashboardInfo.Name, .XMLName = Me.DashboardInfo.XMLName}, Nothing)
+            MessageBox.Show(String.Format("XML del dashboard '{0}' con ID {1} ha sido actualizado", Me.DashboardInfo.Name, IdDashboard), "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             ' MsgXML was set by the IsValidXML call above and holds only the latest parse error.
             MessageBox.Show(MsgXML, "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
     End Sub
     Private Sub xEBD490010_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        Dim EDI As New CLS_DashboardBAL
-        Dim DI As CLS_DashboardInfo = EDI.GetEntityObject(Me.DashboardInfo.Id)
+        Dim StoredDashboardInfo As CLS_DashboardInfo = New CLS_DashboardBAL().GetEntityObject(Me.DashboardInfo.Id)
         ' The stored copy replaces DashboardInfo only when it parses, so callers reading it after
         ' closing see the last saved XML, not unsaved edits.
-        If IsValidXML(DI.XMLContent) Then
-            Me.DashboardInfo = DI
+        If IsValidXML(StoredDashboardInfo.XMLContent) Then
+            Me.DashboardInfo = StoredDashboardInfo
         End If
     End Sub
 #End Region
